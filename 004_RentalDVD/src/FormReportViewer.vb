@@ -1,0 +1,3 @@
+Public Class FormReportViewer
+    ' ModuleLaporan fills ReportViewerLaporan before the form is shown.
+End Class
