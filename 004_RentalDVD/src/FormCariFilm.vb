@@ -15,7 +15,6 @@ Public Class FormCariFilm
             End With
         Loop
 
-        Query.Dispose()
         DR.Close()
 
     End Sub
@@ -56,7 +55,6 @@ Public Class FormCariFilm
             End Try
         End If
 
-        Query.Dispose()
         DR.Close()
         Query.Parameters.Clear()
 
@@ -92,7 +90,6 @@ Public Class FormCariFilm
             End With
         Loop
 
-        Query.Dispose()
         DR.Close()
         Query.Parameters.Clear()
 

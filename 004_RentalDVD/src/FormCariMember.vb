@@ -12,7 +12,6 @@ Public Class FormCariMember
                 .subitems.add(DR("AlamatMember"))
             End With
         End While
-        Query.Dispose()
         DR.Close()
 
     End Sub
@@ -51,7 +50,6 @@ Public Class FormCariMember
             End With
         End While
         Query.Parameters.Clear()
-        Query.Dispose()
         DR.Close()
     End Sub
 End Class

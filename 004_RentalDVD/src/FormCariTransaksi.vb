@@ -25,7 +25,6 @@ Public Class FormCariTransaksi
 
         Loop
 
-        Query.Dispose()
         DR.Close()
 
 
@@ -62,7 +61,6 @@ Public Class FormCariTransaksi
             FormTransaksi.PictureCover.Image = Nothing
             FormTransaksi.CmdKembali.Enabled = True
         End If
-        Query.Dispose()
         DR.Close()
         Query.Parameters.Clear()
         Me.Close()
@@ -106,7 +104,6 @@ Public Class FormCariTransaksi
 
         Loop
 
-        Query.Dispose()
         DR.Close()
         Query.Parameters.Clear()
 

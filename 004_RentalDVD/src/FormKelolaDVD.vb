@@ -47,7 +47,6 @@ Public Class FormKelolaDVD
             ListItem.SubItems.add(DR("KategoriDVD")) 'ikut kolom ke 4
             ListItem.SubItems.add(DR("JumlahDVD")) 'ikut judul kolom ke 5
         Loop
-        Query.Dispose() 'Menghapus Query
         ' Every method here reuses the same Query and DR, so the reader is closed before the next
         ' one opens.
         DR.Close() 'Menutup DataReader
@@ -65,7 +64,6 @@ Public Class FormKelolaDVD
             ListItem = TabelKategori.Items.Add(DR("IDKategori")) 'ikut kolom 1
             ListItem.SubItems.add(DR("NamaKategori")) 'ikut kolom 2
         Loop
-        Query.Dispose() 'Menghapus Query
         DR.Close() 'Menutup DataReader
     End Sub
 
@@ -76,7 +74,7 @@ Public Class FormKelolaDVD
         Query.Connection = Conn
         DR = Query.ExecuteReader
 
-        ' On an empty table no row is read and TxtKodeFilm keeps whatever text it already had.
+        ' On an empty table no row is read and numbering starts at "KD-DVD-1".
         If DR.Read() = True Then
 
             Dim Matriks As String = DR("akhir") 'Menyimpan Kode dalam variable Data Type String
@@ -90,6 +88,8 @@ Public Class FormKelolaDVD
             ' stored code held.
             TxtKodeFilm.Text = "KD-DVD-" & NomorUrut + 1 'Setelah Variable Diolah maka Penggabungan Kembali Kode disatukan
 
+        Else
+            TxtKodeFilm.Text = "KD-DVD-1"
         End If
         DR.Close() 'Menutup DataReader '
 
@@ -111,6 +111,8 @@ Public Class FormKelolaDVD
             ' Worked example: "KT-DVD-7" gives "7", then 8, then "KT-DVD-8".
             TxtKodeKategori.Text = "KT-DVD-" & NomorUrut + 1 'Setelah Variable Diolah maka Penggabungan Kembali Kode disatukan
 
+        Else
+            TxtKodeKategori.Text = "KT-DVD-1"
         End If
         DR.Close() 'Menutup DataReader '
     End Sub
@@ -171,7 +173,6 @@ Public Class FormKelolaDVD
                     PicturePreview.Image = Nothing
                 End Try
             End While
-            Query.Dispose()
             DR.Close()
             Query.Parameters.Clear()
         End With
@@ -239,7 +240,6 @@ Public Class FormKelolaDVD
         Else
             Ditemukan = False
         End If
-        Query.Dispose()
         DR.Close()
         Query.Parameters.Clear()
         Dim Pesan As String
@@ -355,7 +355,6 @@ Public Class FormKelolaDVD
             Else
                 Ditemukan = False
             End If
-            Query.Dispose()
             DR.Close()
             Query.Parameters.Clear()
             ' An existing ID is updated, otherwise a new category row is inserted under the
@@ -440,7 +439,6 @@ Public Class FormKelolaDVD
             ListItem.SubItems.add(DR("KategoriDVD")) 'ikut kolom ke 4
             ListItem.SubItems.add(DR("JumlahDVD")) 'ikut judul kolom ke 5
         Loop
-        Query.Dispose() 'Menghapus Query
         DR.Close() 'Menutup DataReader
         Query.Parameters.Clear()
     End Sub
@@ -463,7 +461,6 @@ Public Class FormKelolaDVD
             ListItem = TabelKategori.Items.Add(DR("IDKategori")) 'ikut kolom 1
             ListItem.SubItems.add(DR("NamaKategori")) 'ikut kolom 2
         Loop
-        Query.Dispose() 'Menghapus Query
         DR.Close() 'Menutup DataReader
         Query.Parameters.Clear()
     End Sub

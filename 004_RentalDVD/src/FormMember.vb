@@ -18,7 +18,6 @@ Public Class FormMember
                 .subitems.add(DR.Item("AlamatMember"))
             End With
         End While
-        Query.Dispose()
         DR.Close()
     End Sub
 
@@ -65,6 +64,7 @@ Public Class FormMember
             Query.CommandText = "SELECT Max(CAST(substr(KodeMember, 9) AS INTEGER)) AS Akhir FROM TabelMember"
             Query.Connection = Conn
             DR = Query.ExecuteReader
+            DR.Read()
             Dim Akhir As String = DR.Item("Akhir")
             Dim Pisah() As String
             Dim NoBaru As String
@@ -175,7 +175,6 @@ Public Class FormMember
                 .subitems.add(DR.Item("AlamatMember"))
             End With
         End While
-        Query.Dispose()
         DR.Close()
     End Sub
 

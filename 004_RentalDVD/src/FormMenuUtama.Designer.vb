@@ -44,6 +44,7 @@ Partial Class FormMenuUtama
         Me.CmdLapDVD = New Qios.DevSuite.Components.QCompositeMenuItem()
         Me.CmdLapMember = New Qios.DevSuite.Components.QCompositeMenuItem()
         Me.CmdLapTransaksi = New Qios.DevSuite.Components.QCompositeMenuItem()
+        Me.CmdKwitansi = New Qios.DevSuite.Components.QCompositeMenuItem()
         Me.RibbonPanelFilterDVD = New Qios.DevSuite.Components.Ribbon.QRibbonPanel()
         Me.QCompositeItemControl3 = New Qios.DevSuite.Components.QCompositeItemControl()
         Me.ComboKategoriDVD = New Qios.DevSuite.Components.QComboBox()
@@ -212,6 +213,7 @@ Partial Class FormMenuUtama
         Me.QRibbonItem1.ChildItems.Add(Me.CmdLapDVD)
         Me.QRibbonItem1.ChildItems.Add(Me.CmdLapMember)
         Me.QRibbonItem1.ChildItems.Add(Me.CmdLapTransaksi)
+        Me.QRibbonItem1.ChildItems.Add(Me.CmdKwitansi)
         Me.QRibbonItem1.Configuration.Margin = New Qios.DevSuite.Components.QMargin(0, 3, 0, 0)
         Me.QRibbonItem1.Title = "Pilih Laporan"
         '
@@ -226,6 +228,10 @@ Partial Class FormMenuUtama
         'CmdLapTransaksi
         '
         Me.CmdLapTransaksi.Title = "Laporan Transaksi"
+        '
+        'CmdKwitansi
+        '
+        Me.CmdKwitansi.Title = "Kwitansi"
         '
         'RibbonPanelFilterDVD
         '
@@ -518,6 +524,7 @@ Partial Class FormMenuUtama
     Friend WithEvents CmdLapDVD As Qios.DevSuite.Components.QCompositeMenuItem
     Friend WithEvents CmdLapMember As Qios.DevSuite.Components.QCompositeMenuItem
     Friend WithEvents CmdLapTransaksi As Qios.DevSuite.Components.QCompositeMenuItem
+    Friend WithEvents CmdKwitansi As Qios.DevSuite.Components.QCompositeMenuItem
     Friend WithEvents RibbonPanelFilterDVD As Qios.DevSuite.Components.Ribbon.QRibbonPanel
     Friend WithEvents QCompositeItemControl3 As Qios.DevSuite.Components.QCompositeItemControl
     Friend WithEvents ComboKategoriDVD As Qios.DevSuite.Components.QComboBox

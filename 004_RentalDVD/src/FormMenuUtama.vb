@@ -73,7 +73,6 @@ Public Class FormMenuUtama
                     MessageBox.Show("Data User yang anda tidak sesuai, Silahkan periksa kembali !", "Peringatan !", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     TxtUserName.Focus()
                 End If
-                Query.Dispose()
                 DR.Close()
                 Query.Parameters.Clear()
             End With
@@ -148,7 +147,10 @@ Public Class FormMenuUtama
         FormReportViewer.Show()
     End Sub
 
-    Private Sub CmdKwitansi_ItemActivated(ByVal sender As System.Object, ByVal e As Qios.DevSuite.Components.QCompositeEventArgs)
+    Private Sub CmdKwitansi_ItemActivated(ByVal sender As System.Object, ByVal e As Qios.DevSuite.Components.QCompositeEventArgs) Handles CmdKwitansi.ItemActivated
+        RibbonPanelFilterDVD.Visible = False
+        RibbonPanelFilterTglPinjam.Visible = False
+        RibbonPanelFilterMember.Visible = False
         Tutup()
         FormReportViewer.MdiParent = Me
         FormReportViewer.WindowState = FormWindowState.Maximized
@@ -173,6 +175,9 @@ Public Class FormMenuUtama
     End Sub
 
     Private Sub CmdLapDVD_ItemActivated(ByVal sender As System.Object, ByVal e As Qios.DevSuite.Components.QCompositeEventArgs) Handles CmdLapDVD.ItemActivated
+        RibbonPanelFilterDVD.Visible = True
+        RibbonPanelFilterTglPinjam.Visible = False
+        RibbonPanelFilterMember.Visible = False
         Tutup()
         FormReportViewer.MdiParent = Me
         FormReportViewer.WindowState = FormWindowState.Maximized
@@ -181,6 +186,9 @@ Public Class FormMenuUtama
     End Sub
 
     Private Sub CmdLapMember_ItemActivated(ByVal sender As System.Object, ByVal e As Qios.DevSuite.Components.QCompositeEventArgs) Handles CmdLapMember.ItemActivated
+        RibbonPanelFilterDVD.Visible = False
+        RibbonPanelFilterTglPinjam.Visible = False
+        RibbonPanelFilterMember.Visible = True
         Tutup()
         FormReportViewer.MdiParent = Me
         FormReportViewer.WindowState = FormWindowState.Maximized
@@ -189,6 +197,9 @@ Public Class FormMenuUtama
     End Sub
 
     Private Sub CmdLapTransaksi_ItemActivated(ByVal sender As System.Object, ByVal e As Qios.DevSuite.Components.QCompositeEventArgs) Handles CmdLapTransaksi.ItemActivated
+        RibbonPanelFilterDVD.Visible = False
+        RibbonPanelFilterTglPinjam.Visible = True
+        RibbonPanelFilterMember.Visible = False
         Tutup()
         FormReportViewer.MdiParent = Me
         FormReportViewer.WindowState = FormWindowState.Maximized

@@ -32,7 +32,6 @@ Public Class FormTransaksi
                 .subitems.add(DR("Denda"))
             End With
         Loop
-        Query.Dispose()
         DR.Close()
     End Sub
 
@@ -70,14 +69,13 @@ Public Class FormTransaksi
                 PictureCover.Image = Nothing
             End Try
         End If
-        Query.Dispose()
         DR.Close()
     End Sub
 
     Private Sub KodePinjamOtomatis()
         ' The new loan code is built from the highest existing code, and is called on load and
         ' after each new loan or delete.
-        Query.CommandText = "select max(KodeTransaksi) as akhir from TabelTransaksi"
+        Query.CommandText = "select KodeTransaksi as akhir from TabelTransaksi order by length(KodeTransaksi) desc, KodeTransaksi desc limit 1"
         Query.Connection = Conn
         DR = Query.ExecuteReader
         If DR.Read Then
@@ -87,6 +85,8 @@ Public Class FormTransaksi
             ' + binds tighter than &, so the trailing number is added to first and then joined to
             ' the prefix. Example: "PNJ-DVD-7" becomes "PNJ-DVD-8".
             TxtKodePinjam.Text = "PNJ-DVD-" & kdTransaksi + 1
+        Else
+            TxtKodePinjam.Text = "PNJ-DVD-1"
         End If
         DR.Close()
     End Sub
@@ -204,6 +204,7 @@ Public Class FormTransaksi
                             .Parameters.AddWithValue("@KodeDVD", TxtKodeFilm.Text)
                             DR = .ExecuteReader
                             .Parameters.Clear()
+                            DR.Read()
                             JumlahStokDVD = DR("JumlahDVD")
                             DR.Close()
                             ' Stock is lowered only when the result stays at zero or above. This
@@ -284,7 +285,7 @@ Public Class FormTransaksi
                                     If EditTransaksi = True Then
                                         MessageBox.Show("Data DVD " & TxtJudulFilm.Text & " berhasil di Edit !", "Informasi !", MessageBoxButtons.OK, MessageBoxIcon.Information)
                                     Else
-                                        MessageBox.Show("Gagal melekukan peminjaman DVD " & TxtJudulFilm.Text & "!", "Peringatan !", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                                        MessageBox.Show("Data DVD " & TxtJudulFilm.Text & " berhasil di pinjam !", "Informasi !", MessageBoxButtons.OK, MessageBoxIcon.Information)
                                     End If
                                 Catch ex As Exception
                                     MessageBox.Show(ex.Message, "Error !", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -398,6 +399,7 @@ Public Class FormTransaksi
                     .Parameters.AddWithValue("@KodeDVD", TxtKodeFilm.Text)
                     DR = .ExecuteReader
                     .Parameters.Clear()
+                    DR.Read()
                     StatusPengembalian = DR("TanggalKembali")
                     DR.Close()
                 End With

@@ -16,7 +16,6 @@ Public Class FormUser
                 .subitems.add(DR.Item("HakAkses"))
             End With
         Loop
-        Query.Dispose()
         DR.Close()
     End Sub
 
@@ -33,9 +32,10 @@ Public Class FormUser
         End If
         DR.Close()
         If BukaData = True Then
-            Query.CommandText = "SELECT Max(IDUser) AS Akhir FROM TabelUser"
+            Query.CommandText = "SELECT Max(CAST(substr(IDUser, 9) AS INTEGER)) AS Akhir FROM TabelUser"
             Query.Connection = Conn
             DR = Query.ExecuteReader
+            DR.Read()
             Dim Otomatis As String = DR.Item("Akhir")
 
             Dim A() As String = Otomatis.Split("-")
@@ -154,7 +154,6 @@ Public Class FormUser
         Else
             CekHakAkses = False
         End If
-        Query.Dispose()
         DR.Close()
 
         If TxtNamaUser.Text <> "" Then
@@ -243,7 +242,6 @@ Public Class FormUser
                 .subitems.add(DR.Item("HakAkses"))
             End With
         Loop
-        Query.Dispose()
         DR.Close()
     End Sub
 
