@@ -5,7 +5,7 @@ Imports System.Threading
 ''' a WinForms timer finds each MessageBox (a Form under Mono), records its caption and text, and
 ''' answers it with the next answer given (Yes when none is left).
 ''' </summary>
-Public Module Layar
+Friend Module Layar
     Private Penanda As Control
     Public ReadOnly Pesan As New List(Of String)
     Public ReadOnly Jawaban As New Queue(Of DialogResult)
@@ -90,6 +90,53 @@ Public Module Layar
                      End If
                  End Sub)
         Return Menu
+    End Function
+
+    ''' <summary>The program's default form instances (My.Forms).</summary>
+    Friend ReadOnly Property Formulir As Rental_DVD.My.MyProject.MyForms
+        Get
+            Return Rental_DVD.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>Clicks a button as a user does: first the tab pages that hold it are brought to the front.</summary>
+    Public Sub Klik(ByVal Tombol As Button)
+        Dim Induk As Control = Tombol
+        Do While Induk IsNot Nothing
+            If TypeOf Induk Is TabPage Then CType(Induk.Parent, TabControl).SelectedTab = CType(Induk, TabPage)
+            Induk = Induk.Parent
+        Loop
+        Tombol.PerformClick()
+    End Sub
+
+    ''' <summary>Selects a row of a list and clicks, or double-clicks, it.</summary>
+    Public Sub KlikBaris(ByVal Daftar As ListView, ByVal Baris As Integer, Optional ByVal Ganda As Boolean = False)
+        Daftar.SelectedItems.Clear()
+        Daftar.Items(Baris).Selected = True
+        Dim Cara = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        If Ganda Then
+            GetType(Control).GetMethod("OnDoubleClick", Cara).Invoke(Daftar, {EventArgs.Empty})
+            GetType(Control).GetMethod("OnMouseDoubleClick", Cara).Invoke(Daftar, {New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0)})
+        Else
+            GetType(Control).GetMethod("OnClick", Cara).Invoke(Daftar, {EventArgs.Empty})
+        End If
+    End Sub
+
+    ''' <summary>The first column of each row of a list.</summary>
+    Public Function Kode(ByVal Daftar As ListView) As String()
+        Return Daftar.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
+    End Function
+
+    ''' <summary>A JPEG picture loaded the way the program's file dialogs load one.</summary>
+    Public Function Gambar(ByVal Warna As Color) As Image
+        Dim Berkas As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".jpg")
+        Using Bmp As New Bitmap(16, 16)
+            Using G As Graphics = Graphics.FromImage(Bmp)
+                G.Clear(Warna)
+            End Using
+            Bmp.Save(Berkas, Imaging.ImageFormat.Jpeg)
+        End Using
+        Return Image.FromFile(Berkas)
     End Function
 
     Public Function PesanTerakhir() As String
