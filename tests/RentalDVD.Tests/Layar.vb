@@ -64,9 +64,12 @@ Friend Module Layar
         Return Lokasi
     End Function
 
-    ''' <summary>Runs SQL on the program's connection; returns the first value.</summary>
-    Public Function Sql(ByVal Perintah As String) As Object
+    ''' <summary>Runs SQL on the program's connection, values as @p0, @p1 ...; returns the first value.</summary>
+    Public Function Sql(ByVal Perintah As String, ByVal ParamArray Nilai() As Object) As Object
         Using Cmd As New SQLiteCommand(Perintah, ModuleSQLite.Conn)
+            For i = 0 To Nilai.Length - 1
+                Cmd.Parameters.AddWithValue("@p" & i, Nilai(i))
+            Next
             Return Cmd.ExecuteScalar()
         End Using
     End Function
