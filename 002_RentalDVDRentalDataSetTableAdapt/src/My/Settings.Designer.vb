@@ -18,10 +18,10 @@ Namespace My
             End Get
         End Property
         
-        'The program's database, Database\DatabaseRental.db in the folder the program runs from.
+        'The program's database, Database/DatabaseRental.db in the folder the program runs from.
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("data source=Database\DatabaseRental.db"),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("data source=Database/DatabaseRental.db"),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString)>  _
         Public ReadOnly Property DatabaseRentalConnectionString() As String
             Get
