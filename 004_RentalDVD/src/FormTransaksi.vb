@@ -124,13 +124,14 @@ Public Class FormTransaksi
 
     ''' <summary>
     ''' Fine is the number of days late times My.Settings.Denda, where each whole month of
-    ''' difference counts as 30 days. Example: due 28 Jan, returned 3 Feb gives (3 - 28) + 1 × 30 =
-    ''' 5 days. A return on or before the due date gives 0.
+    ''' difference, counted across years, is 30 days. Example: due 28 Jan, returned 3 Feb gives
+    ''' (3 - 28) + 1 × 30 = 5 days; due 28 Dec, returned 3 Jan also gives 5. A return on or before
+    ''' the due date gives 0.
     ''' </summary>
     Public Sub Denda()
         Dim Bulan As String
         If DateDikembalikan.Value > DateKembali.Value Then
-            Bulan = DateDikembalikan.Value.Month - DateKembali.Value.Month
+            Bulan = (DateDikembalikan.Value.Year - DateKembali.Value.Year) * 12 + DateDikembalikan.Value.Month - DateKembali.Value.Month
             If Bulan <> 0 Then
                 Bulan = Bulan * 30
                 TxtDenda.Text = ((DateDikembalikan.Value.Day - DateKembali.Value.Day) + Bulan) * My.Settings.Denda
@@ -171,6 +172,12 @@ Public Class FormTransaksi
             Try
                 With Query
                     .Connection = Conn
+                    ' Copies of a row not yet returned go back to stock first.
+                    .CommandText = "Update TabelDVD Set JumlahDVD = JumlahDVD + ifnull((Select JumlahPinjam From TabelTransaksi Where KodeTransaksi = @KodeTransaksi And KodeDVD = @KodeDVD And TanggalKembali = 'Belum Kembali'), 0) Where KodeDVD = @KodeDVD ;"
+                    .Parameters.Clear()
+                    .Parameters.AddWithValue("@KodeTransaksi", TabelPinjam.SelectedItems.Item(0).SubItems.Item(0).Text)
+                    .Parameters.AddWithValue("@KodeDVD", TabelPinjam.SelectedItems.Item(0).SubItems.Item(4).Text)
+                    .ExecuteNonQuery()
                     ' Only the selected row is removed. The loan code and disc code are read from
                     ' sub-items 0 and 4 of that row.
                     .CommandText = "Delete From TabelTransaksi Where KodeTransaksi = @KodeTransaksi And KodeDVD = @KodeDVD ;"
@@ -207,10 +214,19 @@ Public Class FormTransaksi
                             DR.Read()
                             JumlahStokDVD = DR("JumlahDVD")
                             DR.Close()
+                            ' Copies that this loan row already holds, not yet returned, are added
+                            ' back, so editing the row only takes the difference.
+                            .CommandText = "select ifnull(sum(JumlahPinjam), 0) from TabelTransaksi where KodeTransaksi = @KodeTransaksi And KodeDVD = @KodeDVD And TanggalKembali = 'Belum Kembali'"
+                            .Parameters.AddWithValue("@KodeTransaksi", TxtKodePinjam.Text)
+                            .Parameters.AddWithValue("@KodeDVD", TxtKodeFilm.Text)
+                            JumlahStokDVD = JumlahStokDVD + .ExecuteScalar
+                            .Parameters.Clear()
                             ' Stock is lowered only when the result stays at zero or above. This
-                            ' happens before the transaction row is inserted or updated.
+                            ' happens before the transaction row is inserted or updated, in one
+                            ' transaction, so a failed save leaves the stock as it was.
                             JumlahStokDVD = JumlahStokDVD - TxtJumlahPinjam.Text
                             If JumlahStokDVD >= 0 Then
+                                Dim Simpan As SQLiteTransaction = Conn.BeginTransaction
                                 With Query
                                     .CommandText = "Update TabelDVD set JumlahDVD = @JumlahDVD where KodeDVD = @KodeDVD"
                                     .Connection = Conn
@@ -280,6 +296,7 @@ Public Class FormTransaksi
                                         .ExecuteNonQuery()
                                         .Parameters.Clear()
                                     End With
+                                    Simpan.Commit()
                                     IsiTabelPinjam()
                                     IsiTotalBayar()
                                     If EditTransaksi = True Then
@@ -288,6 +305,7 @@ Public Class FormTransaksi
                                         MessageBox.Show("Data DVD " & TxtJudulFilm.Text & " berhasil di pinjam !", "Informasi !", MessageBoxButtons.OK, MessageBoxIcon.Information)
                                     End If
                                 Catch ex As Exception
+                                    Simpan.Rollback()
                                     MessageBox.Show(ex.Message, "Error !", MessageBoxButtons.OK, MessageBoxIcon.Error)
                                 End Try
                             Else
@@ -302,6 +320,8 @@ Public Class FormTransaksi
                             End If
                         End With
                     Catch ex As Exception
+                        ' A reader left open would block every later query on the shared command.
+                        DR.Close()
                         MessageBox.Show(ex.Message, "Error !", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
                 Else
@@ -331,6 +351,12 @@ Public Class FormTransaksi
         If MessageBox.Show("Hapus data transaksi DVD " & TxtKodePinjam.Text & " dari Member " & TxtNamaMember.Text & " ?", "Peringatan !", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = Windows.Forms.DialogResult.Yes Then
             Try
                 With Query
+                    ' Copies of the rows not yet returned go back to stock first.
+                    .CommandText = "Update TabelDVD Set JumlahDVD = JumlahDVD + ifnull((Select Sum(JumlahPinjam) From TabelTransaksi Where KodeTransaksi = @KodeTransaksi And TabelTransaksi.KodeDVD = TabelDVD.KodeDVD And TanggalKembali = 'Belum Kembali'), 0) ;"
+                    .Connection = Conn
+                    .Parameters.Clear()
+                    .Parameters.AddWithValue("@KodeTransaksi", TxtKodePinjam.Text)
+                    .ExecuteNonQuery()
                     ' This removes every disc row under the current loan code. A fresh code is
                     ' then generated and the inputs are cleared.
                     .CommandText = "Delete from TabelTransaksi Where KodeTransaksi = @KodeTransaksi"
@@ -437,6 +463,7 @@ Public Class FormTransaksi
                     MessageBox.Show("Data DVD " & TxtJudulFilm.Text & " telah dikembalikan pada tanggal " & StatusPengembalian & " !", "Peringatan !", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 End If
             Catch ex As Exception
+                DR.Close()
                 MessageBox.Show(ex.Message, "Error !", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         Else

@@ -105,6 +105,7 @@ Public Class TransaksiTest
 
                      Pinjam(F, 0, "1", "1")
                      Assert.Contains("berhasil di Edit", PesanTerakhir())
+                     Assert.Equal(2L, Sql("select JumlahDVD from TabelDVD where KodeDVD = 'KD-DVD-1'"))
                      Assert.Equal(2L, Sql("select count(*) from TabelTransaksi"))
                      Assert.Equal(5000L, Sql("select HargaPinjam from TabelTransaksi where KodeDVD = 'KD-DVD-1'"))
                      Assert.Equal("13000", F.TxtTotalBayar.Text)
@@ -121,6 +122,14 @@ Public Class TransaksiTest
                      Pinjam(F, 0, "2", "")
                      Assert.Contains("Harap mengisi jumlah DVD Matrix", PesanTerakhir())
                      Assert.Equal(0L, Sql("select count(*) from TabelTransaksi"))
+
+                     ' A save that fails, here on an emptied price, leaves the stock as it was.
+                     F.TxtHarga.Text = ""
+                     F.TxtJumlahPinjam.Text = "1"
+                     Klik(F.CmdPinjam)
+                     Assert.StartsWith("Error !", PesanTerakhir())
+                     Assert.Equal(0L, Sql("select count(*) from TabelTransaksi"))
+                     Assert.Equal(3L, Sql("select JumlahDVD from TabelDVD where KodeDVD = 'KD-DVD-1'"))
                  End Sub)
     End Sub
 
@@ -156,6 +165,7 @@ Public Class TransaksiTest
                      Assert.Contains("Hapus Data Peminjaman DVD Titanic", PesanTerakhir())
                      Assert.Equal({"PNJ-DVD-1"}, Kode(F.TabelPinjam))
                      Assert.Equal(0L, Sql("select count(*) from TabelTransaksi where KodeDVD = 'KD-DVD-2'"))
+                     Assert.Equal(1L, Sql("select JumlahDVD from TabelDVD where KodeDVD = 'KD-DVD-2'"))
                  End Sub)
     End Sub
 
@@ -170,6 +180,7 @@ Public Class TransaksiTest
                      Assert.Contains("Hapus data transaksi DVD PNJ-DVD-1", PesanTerakhir())
                      Assert.Equal(0L, Sql("select count(*) from TabelTransaksi"))
                      Assert.Empty(F.TabelPinjam.Items)
+                     Assert.Equal(4L, Sql("select sum(JumlahDVD) from TabelDVD"))
                  End Sub)
     End Sub
 
@@ -228,6 +239,20 @@ Public Class TransaksiTest
                      Klik(F.CmdKembali)
                      Assert.Contains("telah dikembalikan pada tanggal " & CStr(New Date(2026, 12, 6)), PesanTerakhir())
                      Assert.Equal(3L, Sql("select JumlahDVD from TabelDVD where KodeDVD = 'KD-DVD-1'"))
+
+                     ' Deleting the returned row gives no copies back a second time.
+                     F.TabelPinjam.Items(0).Selected = True
+                     F.DeleteToolStrip.PerformClick()
+                     Assert.Equal(0L, Sql("select count(*) from TabelTransaksi"))
+                     Assert.Equal(3L, Sql("select JumlahDVD from TabelDVD where KodeDVD = 'KD-DVD-1'"))
+
+                     ' A film that is not in this loan: the error is told and the screen goes on working.
+                     Klik(F.CmdCariFilm)
+                     KlikBaris(Formulir.FormCariFilm.TabelFilm, 1, Ganda:=True)
+                     Klik(F.CmdKembali)
+                     Assert.StartsWith("Error !", PesanTerakhir())
+                     Klik(F.CmdBaru)
+                     Assert.Equal("PNJ-DVD-1", F.TxtKodePinjam.Text)
                  End Sub)
     End Sub
 
@@ -241,6 +266,9 @@ Public Class TransaksiTest
                      F.Denda()
                      Assert.Equal("0", F.TxtDenda.Text)
                      F.DateDikembalikan.Value = New Date(2026, 12, 3)
+                     Assert.Equal("5000", F.TxtDenda.Text)
+                     F.DateKembali.Value = New Date(2026, 12, 28)
+                     F.DateDikembalikan.Value = New Date(2027, 1, 3)
                      Assert.Equal("5000", F.TxtDenda.Text)
                  End Sub)
     End Sub
