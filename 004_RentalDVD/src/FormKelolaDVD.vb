@@ -160,16 +160,18 @@ Public Class FormKelolaDVD
                 TxtHargaFilm.Text = DR("HargaDVD")
                 TxtJumlahFilm.Text = DR("JumlahDVD")
                 ComboKategori.Text = DR("KategoriDVD")
-                ' A null or unreadable blob in either column lands in the Catch and clears both
-                ' pictures, even when only one of them failed.
+                ' A null or unreadable blob lands in its own Catch and clears only that picture.
                 Try
                     Dim imgArray() As Byte = DR("CoverDVD")
-                    Dim imgArraySmall() As Byte = DR("PreviewDVD")
                     PictureCover.Image = Image.FromStream(New IO.MemoryStream(imgArray))
+                Catch ex As Exception
+                    PictureCover.Image = Nothing
+                End Try
+                Try
+                    Dim imgArraySmall() As Byte = DR("PreviewDVD")
                     PicturePreview.Image = Image.FromStream(New IO.MemoryStream(imgArraySmall))
 
                 Catch ex As Exception
-                    PictureCover.Image = Nothing
                     PicturePreview.Image = Nothing
                 End Try
             End While
@@ -211,15 +213,18 @@ Public Class FormKelolaDVD
         Dim Preview As Byte()
         Dim StreamC As New IO.MemoryStream
         Dim StreamP As New IO.MemoryStream
-        ' If either box holds no image, Save throws and the Catch sets both arrays to Nothing, so
-        ' CoverDVD and PreviewDVD are both written as Nothing.
+        ' A box that holds no image makes its Save throw, and only that column is written as
+        ' Nothing.
         Try
             PictureCover.Image.Save(StreamC, PictureCover.Image.RawFormat)
             Cover = StreamC.GetBuffer()
+        Catch ex As Exception
+            Cover = Nothing
+        End Try
+        Try
             PicturePreview.Image.Save(StreamP, PicturePreview.Image.RawFormat)
             Preview = StreamP.GetBuffer()
         Catch ex As Exception
-            Cover = Nothing
             Preview = Nothing
         End Try
         ' The byte arrays are already taken, so the streams can be closed before the database

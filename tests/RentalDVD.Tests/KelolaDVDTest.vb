@@ -45,6 +45,14 @@ Public Class KelolaDVDTest
                      Assert.Contains("berhasil di ubah", PesanTerakhir())
                      Assert.Equal(5L, Sql("select JumlahDVD from TabelDVD where NamaDVD = 'Matrix Reloaded' and KategoriDVD = 'Aksi'"))
                      Assert.Equal(2L, Sql("select count(*) from TabelDVD"))
+
+                     ' A preview emptied on its own keeps the cover, in the database and when loaded again.
+                     F.PicturePreview.Image = Nothing
+                     Klik(F.CmdSimpan)
+                     Assert.Equal(1L, Sql("select count(*) from TabelDVD where KodeDVD = 'KD-DVD-1' and CoverDVD is not null and PreviewDVD is null"))
+                     KlikBaris(F.TabelDVD, 0)
+                     Assert.NotNull(F.PictureCover.Image)
+                     Assert.Null(F.PicturePreview.Image)
                  End Sub)
     End Sub
 
