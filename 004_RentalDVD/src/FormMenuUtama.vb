@@ -151,10 +151,12 @@ Public Class FormMenuUtama
         RibbonPanelFilterDVD.Visible = False
         RibbonPanelFilterTglPinjam.Visible = False
         RibbonPanelFilterMember.Visible = False
+        ' The receipt is for the loan on the Transaksi screen, read before Tutup closes it.
+        Dim KodeTransaksi As String = FormTransaksi.TxtKodePinjam.Text
         Tutup()
         FormReportViewer.MdiParent = Me
         FormReportViewer.WindowState = FormWindowState.Maximized
-        ReportKwitansi()
+        ReportKwitansi(KodeTransaksi)
         FormReportViewer.Show()
     End Sub
 

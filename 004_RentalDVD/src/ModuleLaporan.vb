@@ -83,7 +83,7 @@ Module ModuleLaporan
             .ReportViewerLaporan.RefreshReport()
         End With
     End Sub
-    Public Sub ReportKwitansi()
+    Public Sub ReportKwitansi(ByVal KodeTransaksi As String)
         Dim Data As DataSet
         Dim MyReportDataSource As ReportDataSource
         With FormReportViewer.ReportViewerLaporan.LocalReport
@@ -91,16 +91,18 @@ Module ModuleLaporan
             .DataSources.Clear()
         End With
         With Query
-            ' The receipt reads the same view as the rental report, unfiltered; only the rdlc and
-            ' the dataset name differ.
-            .CommandText = "Select * from ViewReportTransaksi"
+            ' The receipt reads the same view as the rental report, for the one loan code only.
+            .CommandText = "Select * from ViewReportTransaksi Where KodeTransaksi = @KodeTransaksi"
             .Connection = Conn
+            .Parameters.Clear()
+            .Parameters.AddWithValue("@KodeTransaksi", KodeTransaksi)
         End With
         Data = New DataSet
         With DA
             .SelectCommand = Query
             .Fill(Data, "ViewReportTransaksi")
         End With
+        Query.Parameters.Clear()
         MyReportDataSource = New ReportDataSource("DataSetKwitansi", Data.Tables("ViewReportTransaksi"))
         With FormReportViewer
             .ReportViewerLaporan.LocalReport.DataSources.Add(MyReportDataSource)
@@ -148,21 +150,20 @@ Module ModuleLaporan
             .DataSources.Clear()
         End With
         With Query
-            ' BETWEEN includes both ends, so rentals on the start and end dates are both kept.
-            .CommandText = "SELECT * from ViewReportTransaksi Where TanggalPinjam Between @TanggalAwal And @TanggalAkhir ;"
+            .CommandText = "SELECT * from ViewReportTransaksi"
             .Connection = Conn
-            .Parameters.Clear()
-            ' Each date is sent as text in the current culture format, so TanggalPinjam must be
-            ' stored in that same form for the range to match.
-            .Parameters.AddWithValue("@TanggalAwal", CStr(FormMenuUtama.DateAwal.Value.Date))
-            .Parameters.AddWithValue("@TanggalAkhir", CStr(FormMenuUtama.DateAkhir.Value.Date))
         End With
         Data = New DataSet
         With DA
             .SelectCommand = Query
             .Fill(Data, "ViewReportTransaksi")
         End With
-        Query.Parameters.Clear()
+        ' TanggalPinjam is text in the current culture's format, so it is read back as a date and
+        ' compared by day; rentals on the start and end dates are both kept.
+        For Each Baris As DataRow In Data.Tables("ViewReportTransaksi").Select()
+            If CDate(Baris("TanggalPinjam")).Date < FormMenuUtama.DateAwal.Value.Date Or CDate(Baris("TanggalPinjam")).Date > FormMenuUtama.DateAkhir.Value.Date Then Baris.Delete()
+        Next
+        Data.AcceptChanges()
         MyReportDataSource = New ReportDataSource("DataSetTransaksi", Data.Tables("ViewReportTransaksi"))
         With FormReportViewer
             .ReportViewerLaporan.LocalReport.DataSources.Add(MyReportDataSource)

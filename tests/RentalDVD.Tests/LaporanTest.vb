@@ -63,16 +63,25 @@ Public Class LaporanTest
                      Menu.DateAwal.Value = New Date(2026, 12, 5)
                      Menu.DateAkhir.Value = New Date(2026, 12, 20)
                      Assert.Equal({"PNJ-DVD-2"}, Laporan("KodeTransaksi"))
+                     Menu.DateAkhir.Value = New Date(2026, 12, 10)
+                     Assert.Equal({"PNJ-DVD-2"}, Laporan("KodeTransaksi"))
+                     Menu.DateAwal.Value = New Date(2026, 11, 1)
+                     Menu.DateAkhir.Value = New Date(2027, 1, 5)
+                     Assert.Equal({"PNJ-DVD-1", "PNJ-DVD-2"}, Laporan("KodeTransaksi"))
                  End Sub)
     End Sub
 
     <Fact>
-    Public Sub Kwitansi_BarisPeminjaman()
+    Public Sub Kwitansi_BarisPeminjamanDiLayarTransaksi()
         Dim Menu = BukaLaporan()
         Jalankan(Sub()
+                     Klik(Menu.CmdTransaksi)
+                     Klik(Formulir.FormTransaksi.CmdCariPeminjaman)
+                     KlikBaris(Formulir.FormCariTransaksi.TabelTransaksi, 1, Ganda:=True)
+                     Menu.RibbonMenuUtama.SelectedTab = Menu.RibbonPageLaporan
                      Menu.CmdKwitansi.PerformClick()
                      Assert.IsType(Of Rental_DVD.FormReportViewer)(Menu.ActiveMdiChild)
-                     Assert.Equal({"10000", "4000"}, Laporan("HargaPinjam"))
+                     Assert.Equal({"4000"}, Laporan("HargaPinjam"))
                      Assert.False(Menu.RibbonPanelFilterDVD.Visible)
                  End Sub)
     End Sub
