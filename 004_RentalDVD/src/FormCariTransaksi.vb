@@ -75,13 +75,13 @@ Public Class FormCariTransaksi
         ' Matches the exact item text. Any other text typed into the combo box falls through to
         ' the member-name search.
         If ComboCari.Text = "Kode Transaksi" Then
-            Query.CommandText = "SELECT TabelTransaksi.KodeTransaksi, TabelMember.KodeMember, TabelMember.NamaMember, TabelTransaksi.TanggalPinjam "
+            Query.CommandText = "SELECT DISTINCT TabelTransaksi.KodeTransaksi, TabelMember.KodeMember, TabelMember.NamaMember, TabelTransaksi.TanggalPinjam "
             Query.CommandText += "FROM TabelTransaksi INNER JOIN TabelMember ON TabelMember.KodeMember = TabelTransaksi.KodeMember Where KodeTransaksi like @Cari ;"
         ElseIf ComboCari.Text = "Kode Member" Then
-            Query.CommandText = "SELECT TabelTransaksi.KodeTransaksi, TabelMember.KodeMember, TabelMember.NamaMember, TabelTransaksi.TanggalPinjam "
+            Query.CommandText = "SELECT DISTINCT TabelTransaksi.KodeTransaksi, TabelMember.KodeMember, TabelMember.NamaMember, TabelTransaksi.TanggalPinjam "
             Query.CommandText += "FROM TabelTransaksi INNER JOIN TabelMember ON TabelMember.KodeMember = TabelTransaksi.KodeMember Where TabelMember.KodeMember like @Cari ;"
         Else
-            Query.CommandText = "SELECT TabelTransaksi.KodeTransaksi, TabelMember.KodeMember, TabelMember.NamaMember, TabelTransaksi.TanggalPinjam "
+            Query.CommandText = "SELECT DISTINCT TabelTransaksi.KodeTransaksi, TabelMember.KodeMember, TabelMember.NamaMember, TabelTransaksi.TanggalPinjam "
             Query.CommandText += "FROM TabelTransaksi INNER JOIN TabelMember ON TabelMember.KodeMember = TabelTransaksi.KodeMember Where TabelMember.NamaMember like @Cari ;"
         End If
         ' Query is shared across this form's handlers, so parameters from an earlier run are

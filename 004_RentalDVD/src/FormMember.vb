@@ -301,7 +301,7 @@ Public Class FormMember
         End If
     End Sub
 
-    Private Sub CmdHapus_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles CmdHapus.KeyPress
+    Private Sub TxtNoTelp_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtNoTelp.KeyPress
         ' Only digits, backspace (character code 8) and a period get through. All other keys are
         ' swallowed.
         If Not (e.KeyChar() >= "0" And e.KeyChar() <= "9") And Asc(e.KeyChar) <> 8 And e.KeyChar <> "." Then
