@@ -113,7 +113,7 @@ Public Class TransaksiTest
     End Sub
 
     <Fact>
-    Public Sub Pinjam_LamaAtauJumlahKosong_Peringatan()
+    Public Sub Pinjam_IsianKosongAtauGagal_TidakMenyimpanDanStokTetap()
         Dim F = BukaTransaksi()
         Jalankan(Sub()
                      PilihMember(F, 0)
