@@ -67,7 +67,6 @@ Public Class FormCariTransaksi
 
         FormTransaksi.IsiTotalBayar()
         FormTransaksi.IsiTabelPinjam()
-        Me.Close()
 
     End Sub
 

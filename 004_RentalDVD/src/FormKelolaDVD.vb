@@ -77,8 +77,8 @@ Public Class FormKelolaDVD
         ' On an empty table no row is read and numbering starts at "KD-DVD-1".
         If DR.Read() = True Then
 
-            Dim Matriks As String = DR("akhir") 'Menyimpan Kode dalam variable Data Type String
-            Dim PecahData() As String = Matriks.Split("-") 'Memecah Kode DVD pada Tanda Hubung
+            Dim Akhir As String = DR("akhir") 'Menyimpan Kode dalam variable Data Type String
+            Dim PecahData() As String = Akhir.Split("-") 'Memecah Kode DVD pada Tanda Hubung
             ' Only the part after the last hyphen is used, so it must be all digits for the
             ' addition to work.
             Dim NomorUrut As String = PecahData(UBound(PecahData)) 'Menyimpan Pecahan Array Terakhir
@@ -104,8 +104,8 @@ Public Class FormKelolaDVD
 
         If DR.Read() = True Then
 
-            Dim Matriks As String = DR("akhir") 'Menyimpan Kode dalam variable Data Type String
-            Dim PecahData() As String = Matriks.Split("-") 'Memecah Kode DVD pada Tanda Hubung
+            Dim Akhir As String = DR("akhir") 'Menyimpan Kode dalam variable Data Type String
+            Dim PecahData() As String = Akhir.Split("-") 'Memecah Kode DVD pada Tanda Hubung
             Dim NomorUrut As String = PecahData(UBound(PecahData)) 'Menyimpan Pecahan Array Terakhir
 
             ' Worked example: "KT-DVD-7" gives "7", then 8, then "KT-DVD-8".
@@ -272,7 +272,7 @@ Public Class FormKelolaDVD
                 .ExecuteNonQuery()
                 .Parameters.Clear()
             End With
-            MessageBox.Show("" & Pesan & "", "Informasi !", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(Pesan, "Informasi !", MessageBoxButtons.OK, MessageBoxIcon.Information)
             IsiTabelDVD()
             ' The row now exists in the table, so deleting it is allowed.
             CmdHapus.Enabled = True

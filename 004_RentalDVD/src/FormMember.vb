@@ -47,17 +47,17 @@ Public Class FormMember
         Query.CommandText = "Select KodeMember from TabelMember"
         Query.Connection = Conn
         DR = Query.ExecuteReader
-        Dim Terakhir As Boolean
+        Dim Ditemukan As Boolean
         ' This reader only checks whether any member exists. An empty table starts numbering at
         ' "DVD-MBR-1".
         If DR.Read Then
-            Terakhir = True
+            Ditemukan = True
         Else
-            Terakhir = False
+            Ditemukan = False
         End If
         DR.Close()
 
-        If Terakhir = True Then
+        If Ditemukan = True Then
             ' KodeMember has the form "DVD-MBR-n". The prefix is 8 characters, so substr from
             ' position 9 takes n. Casting to INTEGER makes MAX compare numbers, so "DVD-MBR-10"
             ' beats "DVD-MBR-9".
@@ -111,10 +111,10 @@ Public Class FormMember
             ' lands in the catch and shows an empty picture.
             Try
                 'push the binary data into a byte array
-                Dim a() As Byte = DR.Item("FotoMember")
+                Dim Gambar() As Byte = DR.Item("FotoMember")
 
                 'push the bytearray into a stream
-                Dim ms As New MemoryStream(a)
+                Dim ms As New MemoryStream(Gambar)
 
                 'set the picturebox to the resultant stream
                 PictureMember.Image = System.Drawing.Image.FromStream(ms)
@@ -139,11 +139,11 @@ Public Class FormMember
     End Sub
 
     Private Sub PictureMember_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureMember.Click
-        Dim id As New OpenFileDialog
-        id.Filter = "File Gambar (*.jpg)|*.jpg|All files (*.*)|*.*"
+        Dim Fd As New OpenFileDialog
+        Fd.Filter = "File Gambar (*.jpg)|*.jpg|All files (*.*)|*.*"
 
-        If id.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            PictureMember.Image = System.Drawing.Image.FromFile(id.FileName)
+        If Fd.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            PictureMember.Image = System.Drawing.Image.FromFile(Fd.FileName)
         Else
             ' Cancelling the dialog clears any photo already shown.
             PictureMember.Image = Nothing
@@ -189,14 +189,14 @@ Public Class FormMember
                 Query.Parameters.AddWithValue("@KodeMember", TxtKodeMember.Text)
                 DR = Query.ExecuteReader
                 Query.Parameters.Clear()
-                Dim Terakhir As Boolean
+                Dim Ditemukan As Boolean
                 ' If a row with this code exists, the save is an update; otherwise it is an
                 ' insert. The code box is never enabled, so the code is always generated or loaded
                 ' from the list.
                 If DR.Read Then
-                    Terakhir = True
+                    Ditemukan = True
                 Else
-                    Terakhir = False
+                    Ditemukan = False
                 End If
                 DR.Close()
 
@@ -214,10 +214,10 @@ Public Class FormMember
                 ms.Close()
 
                 Dim Pesan As String
-                If Terakhir = False Then
+                If Ditemukan = False Then
                     'Menyimpan Data Baru
-                    Query.CommandText = "Insert into TabelMember (KodeMember, NamaMember, TglDaftar, NoTelp, AlamatMember, FotoMember) values "
                     With Query
+                        .CommandText = "Insert into TabelMember (KodeMember, NamaMember, TglDaftar, NoTelp, AlamatMember, FotoMember) values "
                         .CommandText &= "(@KodeMember, @NamaMember, @TglDaftar, @NoTelp, @AlamatMember, @FotoMember ) ;"
                     End With
                     Pesan = "Data Member  " & TxtNamaMember.Text & " berhasil di simpan !"
@@ -225,9 +225,6 @@ Public Class FormMember
                     'Edit Data
                     With Query
                         .CommandText = "Update TabelMember set KodeMember = @KodeMember, NamaMember = @NamaMember, TglDaftar = @TglDaftar"
-                    End With
-
-                    With Query
                         .CommandText &= ", NoTelp = @NoTelp, AlamatMember = @AlamatMember, FotoMember = @FotoMember Where KodeMember = @KodeMember ;"
                     End With
                     Pesan = "Data Member  " & TxtNamaMember.Text & " berhasil di Update !"
@@ -269,7 +266,7 @@ Public Class FormMember
     End Sub
 
     Private Sub CmdHapus_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdHapus.Click
-        If MessageBox.Show("Hapus data Member : " & TxtNamaMember.Text & "", "Peringatan !", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
+        If MessageBox.Show("Hapus data Member : " & TxtNamaMember.Text, "Peringatan !", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
             If MessageBox.Show("Data Transaksi yang dilakukan oleh Member : " & TxtNamaMember.Text & " juga akan terhaspus ! Anda yakin ?", "Peringatan !", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 Try
                     ' The member row is removed before its transactions. Both deletes are keyed by
@@ -302,9 +299,8 @@ Public Class FormMember
     End Sub
 
     Private Sub TxtNoTelp_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TxtNoTelp.KeyPress
-        ' Only digits, backspace (character code 8) and a period get through. All other keys are
-        ' swallowed.
-        If Not (e.KeyChar() >= "0" And e.KeyChar() <= "9") And Asc(e.KeyChar) <> 8 And e.KeyChar <> "." Then
+        ' Only digits, backspace and a period get through. All other keys are swallowed.
+        If Not (e.KeyChar >= "0" And e.KeyChar <= "9") And e.KeyChar <> ControlChars.Back And e.KeyChar <> "." Then
             e.Handled = True
         End If
     End Sub

@@ -61,8 +61,8 @@ Public Class FormMenuUtama
                     RibbonMenuUtama.Enabled = True
                     TxtPassword.Text = ""
                     TxtUserName.Text = ""
-                    Dim GetHakAkses As String = DR("HakAkses")
-                    If GetHakAkses = "Administrator" Then
+                    Dim HakAkses As String = DR("HakAkses")
+                    If HakAkses = "Administrator" Then
                         CmdSeting.Enabled = True
                         CmdUser.Enabled = True
                     Else

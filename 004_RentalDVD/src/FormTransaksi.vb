@@ -52,12 +52,11 @@ Public Class FormTransaksi
         If DR.Read Then
             TxtKodeFilm.Text = DR("KodeDVD")
             TxtJudulFilm.Text = DR("NamaDVD")
-            LamaPinjam = (DR("LamaPinjam"))
+            LamaPinjam = DR("LamaPinjam")
             ' LamaPinjam is stored as "<days>-Hari" by CmdPinjam_Click, so the first part after
             ' the split is the day count. Example: "3-Hari" gives "3".
             ArrayLamaPinjam = LamaPinjam.Split("-")
-            Dim KodePinjam As String = ArrayLamaPinjam(0)
-            TxtLamaPinjam.Text = KodePinjam
+            TxtLamaPinjam.Text = ArrayLamaPinjam(0)
             ' This loads the unit price from TabelDVD rather than the stored line total, so saving
             ' again prices the row from scratch.
             TxtHarga.Text = DR("HargaDVD")
@@ -257,8 +256,8 @@ Public Class FormTransaksi
                                 End With
 
                                 If EditTransaksi = False Then
-                                    Query.CommandText = "Insert into TabelTransaksi (KodeTransaksi, KodeMember, KodeDVD, HargaPinjam, TanggalPinjam, LamaPinjam, TanggalKembali, Denda, JumlahPinjam) Values "
                                     With Query
+                                        .CommandText = "Insert into TabelTransaksi (KodeTransaksi, KodeMember, KodeDVD, HargaPinjam, TanggalPinjam, LamaPinjam, TanggalKembali, Denda, JumlahPinjam) Values "
                                         ' The literal 'Belum Kembali' in TanggalKembali marks a
                                         ' loan as not yet returned. CmdKembali_Click compares
                                         ' against this exact text, so the two must stay the same.
@@ -267,11 +266,7 @@ Public Class FormTransaksi
                                 Else
                                     With Query
                                         .CommandText = "Update TabelTransaksi Set KodeTransaksi = @KodeTransaksi, KodeMember = @KodeMember"
-                                    End With
-                                    With Query
                                         .CommandText &= ", KodeDVD = @KodeDVD, HargaPinjam = @HargaPinjam, TanggalPinjam = @TanggalPinjam, LamaPinjam = @LamaPinjam, TanggalKembali = 'Belum Kembali', Denda = @Denda"
-                                    End With
-                                    With Query
                                         .CommandText &= ", JumlahPinjam = @JumlahPinjam Where KodeTransaksi = @KodeTransaksi And KodeDVD = @KodeDVD ;"
                                     End With
                                 End If

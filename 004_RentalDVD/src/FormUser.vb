@@ -24,24 +24,24 @@ Public Class FormUser
         Query.Connection = Conn
         DR = Query.ExecuteReader
 
-        Dim BukaData As Boolean
+        Dim Ditemukan As Boolean
         If DR.Read = True Then
-            BukaData = True
+            Ditemukan = True
         Else
-            BukaData = False
+            Ditemukan = False
         End If
         DR.Close()
-        If BukaData = True Then
+        If Ditemukan = True Then
             Query.CommandText = "SELECT Max(CAST(substr(IDUser, 9) AS INTEGER)) AS Akhir FROM TabelUser"
             Query.Connection = Conn
             DR = Query.ExecuteReader
             DR.Read()
-            Dim Otomatis As String = DR.Item("Akhir")
+            Dim Akhir As String = DR.Item("Akhir")
 
-            Dim A() As String = Otomatis.Split("-")
-            Dim B As String = A(UBound(A))
+            Dim Pisah() As String = Akhir.Split("-")
+            Dim NoBaru As String = Pisah(UBound(Pisah))
 
-            TxtKodeUser.Text = "USR-DVD-" & B + 1
+            TxtKodeUser.Text = "USR-DVD-" & NoBaru + 1
             DR.Close()
         Else
             TxtKodeUser.Text = "USR-DVD-1"
@@ -137,7 +137,7 @@ Public Class FormUser
         Stream.Close()
 
         Dim HakAkses As String
-        Dim CekHakAkses As Boolean
+        Dim Ditemukan As Boolean
         If OptAdmin.Checked = True Then
             HakAkses = "Administrator"
         Else
@@ -150,9 +150,9 @@ Public Class FormUser
         DR = Query.ExecuteReader
         Query.Parameters.Clear()
         If DR.Read = True Then
-            CekHakAkses = True
+            Ditemukan = True
         Else
-            CekHakAkses = False
+            Ditemukan = False
         End If
         DR.Close()
 
@@ -163,15 +163,15 @@ Public Class FormUser
                 Else
                     Try
                         Dim SQLString As String
-                        Dim TampungValue As String
-                        If CekHakAkses = True Then
+                        Dim Pesan As String
+                        If Ditemukan = True Then
                             SQLString = "update TabelUser set IDUser = @KodeUser, NamaUser = @NamaUser, Password = @Password, HakAkses = @Akses"
                             SQLString = SQLString & ", FotoUser = @GambarUser where IDUser = @KodeUser ;"
-                            TampungValue = "Data User " & TxtNamaUser.Text & " berhasil di ubah !"
+                            Pesan = "Data User " & TxtNamaUser.Text & " berhasil di ubah !"
                         Else
                             SQLString = "insert into TabelUser (IDUser, NamaUser, Password, HakAkses, FotoUser) values (@KodeUser, @NamaUser, @Password"
                             SQLString = SQLString & ", @Akses, @GambarUser) ;"
-                            TampungValue = "Data User " & TxtNamaUser.Text & " berhasil di simpan !"
+                            Pesan = "Data User " & TxtNamaUser.Text & " berhasil di simpan !"
                         End If
                         With Query
                             .Connection = Conn
@@ -185,7 +185,7 @@ Public Class FormUser
                             .ExecuteNonQuery()
                             .Parameters.Clear()
                         End With
-                        MessageBox.Show("" & TampungValue & "", "Informasi !", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        MessageBox.Show(Pesan, "Informasi !", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         IsiTabelUser()
                         CmdHapus.Enabled = True
                     Catch ex As Exception
@@ -225,9 +225,9 @@ Public Class FormUser
 
     Private Sub TxtCari_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtCari.TextChanged
         If ComboCari.Text = "Kode User" Then
-            Query.CommandText = ("SELECT IDUser, NamaUser, Password, HakAkses FROM TabelUser where IDUser like '%' || @Cari || '%' ;")
+            Query.CommandText = "SELECT IDUser, NamaUser, Password, HakAkses FROM TabelUser where IDUser like '%' || @Cari || '%' ;"
         Else
-            Query.CommandText = ("SELECT IDUser, NamaUser, Password, HakAkses FROM TabelUser where NamaUser like '%' || @Cari || '%' ;")
+            Query.CommandText = "SELECT IDUser, NamaUser, Password, HakAkses FROM TabelUser where NamaUser like '%' || @Cari || '%' ;"
         End If
 
         Query.Connection = Conn

@@ -11,7 +11,7 @@ Module ModuleSQLite
     Public Sub Koneksi()
         ' "Default Database" is the setting's default value; any other value is used as the
         ' database file path.
-        If My.Settings.LokasiDatabase = "Default Database" Then Conn.ConnectionString = "Data Source =" & Application.StartupPath & "\Database\DatabaseRental.db" Else Conn.ConnectionString = "Data Source =" & My.Settings.LokasiDatabase & ""
+        If My.Settings.LokasiDatabase = "Default Database" Then Conn.ConnectionString = "Data Source =" & Application.StartupPath & "\Database\DatabaseRental.db" Else Conn.ConnectionString = "Data Source =" & My.Settings.LokasiDatabase
         Try
             Conn.Open()
         Catch ex As Exception
