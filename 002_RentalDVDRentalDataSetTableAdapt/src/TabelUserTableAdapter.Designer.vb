@@ -1,0 +1,281 @@
+
+'''<summary>
+'''Represents the connection and commands used to retrieve and save data.
+'''</summary>
+<Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.ComponentModel.DataObjectAttribute(true),  _
+ Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+    ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+Public Class TabelUserTableAdapter
+    Inherits Global.System.ComponentModel.Component
+    
+    Private WithEvents _adapter As Global.System.Data.SQLite.SQLiteDataAdapter
+    
+    Private _connection As Global.System.Data.SQLite.SQLiteConnection
+    
+    Private _transaction As Global.System.Data.SQLite.SQLiteTransaction
+    
+    Private _commandCollection() As Global.System.Data.SQLite.SQLiteCommand
+    
+    Private _clearBeforeFill As Boolean
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.ClearBeforeFill = true
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Friend ReadOnly Property Adapter() As Global.System.Data.SQLite.SQLiteDataAdapter
+        Get
+            If (Me._adapter Is Nothing) Then
+                Me.InitAdapter
+            End If
+            Return Me._adapter
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Friend Property Connection() As Global.System.Data.SQLite.SQLiteConnection
+        Get
+            If (Me._connection Is Nothing) Then
+                Me.InitConnection
+            End If
+            Return Me._connection
+        End Get
+        Set
+            Me._connection = value
+            If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                Me.Adapter.InsertCommand.Connection = value
+            End If
+            If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                Me.Adapter.DeleteCommand.Connection = value
+            End If
+            If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                Me.Adapter.UpdateCommand.Connection = value
+            End If
+            Dim i As Integer = 0
+            Do While (i < Me.CommandCollection.Length)
+                If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                    CType(Me.CommandCollection(i),Global.System.Data.SQLite.SQLiteCommand).Connection = value
+                End If
+                i = (i + 1)
+            Loop
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Friend Property Transaction() As Global.System.Data.SQLite.SQLiteTransaction
+        Get
+            Return Me._transaction
+        End Get
+        Set
+            Me._transaction = value
+            Dim i As Integer = 0
+            Do While (i < Me.CommandCollection.Length)
+                Me.CommandCollection(i).Transaction = Me._transaction
+                i = (i + 1)
+            Loop
+            If ((Not (Me.Adapter) Is Nothing)  _
+                        AndAlso (Not (Me.Adapter.DeleteCommand) Is Nothing)) Then
+                Me.Adapter.DeleteCommand.Transaction = Me._transaction
+            End If
+            If ((Not (Me.Adapter) Is Nothing)  _
+                        AndAlso (Not (Me.Adapter.InsertCommand) Is Nothing)) Then
+                Me.Adapter.InsertCommand.Transaction = Me._transaction
+            End If
+            If ((Not (Me.Adapter) Is Nothing)  _
+                        AndAlso (Not (Me.Adapter.UpdateCommand) Is Nothing)) Then
+                Me.Adapter.UpdateCommand.Transaction = Me._transaction
+            End If
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected ReadOnly Property CommandCollection() As Global.System.Data.SQLite.SQLiteCommand()
+        Get
+            If (Me._commandCollection Is Nothing) Then
+                Me.InitCommandCollection
+            End If
+            Return Me._commandCollection
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Property ClearBeforeFill() As Boolean
+        Get
+            Return Me._clearBeforeFill
+        End Get
+        Set
+            Me._clearBeforeFill = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub InitAdapter()
+        Me._adapter = New Global.System.Data.SQLite.SQLiteDataAdapter()
+        Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+        tableMapping.SourceTable = "Table"
+        tableMapping.DataSetTable = "TabelUser"
+        tableMapping.ColumnMappings.Add("IDUser", "IDUser")
+        tableMapping.ColumnMappings.Add("NamaUser", "NamaUser")
+        tableMapping.ColumnMappings.Add("Password", "Password")
+        tableMapping.ColumnMappings.Add("HakAkses", "HakAkses")
+        tableMapping.ColumnMappings.Add("FotoUser", "FotoUser")
+        Me._adapter.TableMappings.Add(tableMapping)
+        Me._adapter.InsertCommand = New Global.System.Data.SQLite.SQLiteCommand()
+        Me._adapter.InsertCommand.Connection = Me.Connection
+        Me._adapter.InsertCommand.CommandText = "INSERT INTO [TabelUser] ([IDUser], [NamaUser], [Password], [HakAkses], [FotoUser]"& _ 
+            ") VALUES (@IDUser, @NamaUser, @Password, @HakAkses, @FotoUser)"
+        Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
+        Dim param As Global.System.Data.SQLite.SQLiteParameter = New Global.System.Data.SQLite.SQLiteParameter()
+        param.ParameterName = "@IDUser"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.SourceColumn = "IDUser"
+        Me._adapter.InsertCommand.Parameters.Add(param)
+        param = New Global.System.Data.SQLite.SQLiteParameter()
+        param.ParameterName = "@NamaUser"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.SourceColumn = "NamaUser"
+        Me._adapter.InsertCommand.Parameters.Add(param)
+        param = New Global.System.Data.SQLite.SQLiteParameter()
+        param.ParameterName = "@Password"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.SourceColumn = "Password"
+        Me._adapter.InsertCommand.Parameters.Add(param)
+        param = New Global.System.Data.SQLite.SQLiteParameter()
+        param.ParameterName = "@HakAkses"
+        param.DbType = Global.System.Data.DbType.[String]
+        param.SourceColumn = "HakAkses"
+        Me._adapter.InsertCommand.Parameters.Add(param)
+        param = New Global.System.Data.SQLite.SQLiteParameter()
+        param.ParameterName = "@FotoUser"
+        param.DbType = Global.System.Data.DbType.Binary
+        param.DbType = Global.System.Data.DbType.Binary
+        param.SourceColumn = "FotoUser"
+        Me._adapter.InsertCommand.Parameters.Add(param)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub InitConnection()
+        Me._connection = New Global.System.Data.SQLite.SQLiteConnection()
+        Me._connection.ConnectionString = My.MySettings.Default.DatabaseRentalConnectionString
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub InitCommandCollection()
+        Me._commandCollection = New Global.System.Data.SQLite.SQLiteCommand(0) {}
+        Me._commandCollection(0) = New Global.System.Data.SQLite.SQLiteCommand()
+        Me._commandCollection(0).Connection = Me.Connection
+        Me._commandCollection(0).CommandText = "SELECT [IDUser], [NamaUser], [Password], [HakAkses], [FotoUser] FROM [TabelUser]"
+        Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+     Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+    Public Overloads Overridable Function Fill(ByVal dataTable As RentalDataSet.TabelUserDataTable) As Integer
+        Me.Adapter.SelectCommand = Me.CommandCollection(0)
+        If (Me.ClearBeforeFill = true) Then
+            dataTable.Clear
+        End If
+        Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+        Return returnValue
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+     Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+    Public Overloads Overridable Function GetData() As RentalDataSet.TabelUserDataTable
+        Me.Adapter.SelectCommand = Me.CommandCollection(0)
+        Dim dataTable As RentalDataSet.TabelUserDataTable = New RentalDataSet.TabelUserDataTable()
+        Me.Adapter.Fill(dataTable)
+        Return dataTable
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Public Overloads Overridable Function Update(ByVal dataTable As RentalDataSet.TabelUserDataTable) As Integer
+        Return Me.Adapter.Update(dataTable)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Public Overloads Overridable Function Update(ByVal dataSet As RentalDataSet) As Integer
+        Return Me.Adapter.Update(dataSet, "TabelUser")
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Public Overloads Overridable Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
+        Return Me.Adapter.Update(New Global.System.Data.DataRow() {dataRow})
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+        Return Me.Adapter.Update(dataRows)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+     Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Insert, true)>  _
+    Public Overloads Overridable Function Insert(ByVal IDUser As String, ByVal NamaUser As String, ByVal Password As String, ByVal HakAkses As String, ByVal FotoUser() As Byte) As Integer
+        If (IDUser Is Nothing) Then
+            Me.Adapter.InsertCommand.Parameters(0).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.InsertCommand.Parameters(0).Value = CType(IDUser,String)
+        End If
+        If (NamaUser Is Nothing) Then
+            Me.Adapter.InsertCommand.Parameters(1).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.InsertCommand.Parameters(1).Value = CType(NamaUser,String)
+        End If
+        If (Password Is Nothing) Then
+            Me.Adapter.InsertCommand.Parameters(2).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.InsertCommand.Parameters(2).Value = CType(Password,String)
+        End If
+        If (HakAkses Is Nothing) Then
+            Me.Adapter.InsertCommand.Parameters(3).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.InsertCommand.Parameters(3).Value = CType(HakAkses,String)
+        End If
+        If (FotoUser Is Nothing) Then
+            Me.Adapter.InsertCommand.Parameters(4).Value = Global.System.DBNull.Value
+        Else
+            Me.Adapter.InsertCommand.Parameters(4).Value = CType(FotoUser,Byte())
+        End If
+        Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
+        If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                    <> Global.System.Data.ConnectionState.Open) Then
+            Me.Adapter.InsertCommand.Connection.Open
+        End If
+        Try 
+            Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
+            Return returnValue
+        Finally
+            If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                Me.Adapter.InsertCommand.Connection.Close
+            End If
+        End Try
+    End Function
+End Class
